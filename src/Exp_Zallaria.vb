@@ -281,14 +281,14 @@ Public Class Exp_Zallaria
                     If CDbl(.Item("OT2")) > 0 And WageCodeName <> "2" Then
                         HolidayTotal = TxtOT2.Text.PadRight(10, " "c)
                         HolidayHours = Format((CDbl(.Item("OT2")) / 60) * 10000, "000000000")
-                        HolTotal += CDbl(.Item("OT2Total"))
+                        HolTotal += CDbl(.Item("OT2"))
                         k = "D" & AltID2 & " " & Space(8) & Space(7) & HolidayHours & HolidayTotal
                         csvfile.WriteLine(k)
                     End If
                     If CDbl(.Item("OT3")) > 0 And WageCodeName <> "3" Then
                         HolidayTotal = txtOT3.Text.PadRight(10, " "c)
                         HolidayHours = Format((CDbl(.Item("OT3")) / 60) * 10000, "000000000")
-                        HolTotal += CDbl(.Item("OT3Total"))
+                        HolTotal += CDbl(.Item("OT3"))
                         k = "D" & AltID2 & " " & Space(8) & Space(7) & HolidayHours & HolidayTotal
                         csvfile.WriteLine(k)
                     End If
@@ -347,6 +347,8 @@ Public Class Exp_Zallaria
             ' The line order here is the read order in GetZallariaDefinitions, so change both
             ' together. Failures are silently ignored.
             Dim csvDefFile = File.CreateText(tpDefinitionFileName)
+            ' GetZallariaDefinitions splits on CR, so lines end in CR LF on every platform.
+            csvDefFile.NewLine = vbCrLf
             csvDefFile.WriteLine("V4.00")
             csvDefFile.WriteLine("*******************************")
             csvDefFile.WriteLine(TxtFileLocation.Text)
