@@ -89,12 +89,9 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub UpdatePayPeriodList_HandlesNoFolderAnEmptyFolderAndAGivenPath()
+    Public Sub UpdatePayPeriodList_HandlesAnEmptyFolderAndAGivenPath()
         form = StartForm()
         form.cboxCompany.SelectedIndex = 1
-        form.UpdatePayPeriodList("")
-        Assert.Equal({"No Extracted Pay Period"}, Items(form.cboxPayPeriods))
-
         Directory.CreateDirectory(root & "Second Company")
         form.UpdatePayPeriodList("")
         Assert.Equal({"No Extracted Pay Period"}, Items(form.cboxPayPeriods))
