@@ -46,7 +46,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameterCollection
-        Friend ReadOnly List As New Generic.List(Of OleDbParameter)
+        Private ReadOnly List As New Generic.List(Of OleDbParameter)
 
         Default Public ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
@@ -61,13 +61,9 @@ Namespace Global.System.Data.OleDb
         Public Property CommandType As CommandType = CommandType.Text
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
-        ' The connection must be open. Parameters are passed in order, as Jet's ? placeholders are.
+        ' The connection must be open.
         Friend Function ToSqlite() As Global.Mono.Data.Sqlite.SqliteCommand
-            Dim command As New Global.Mono.Data.Sqlite.SqliteCommand(CommandText, Connection.Sqlite)
-            For Each parameter As OleDbParameter In Parameters.List
-                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter() With {.Value = parameter.Value})
-            Next
-            Return command
+            Return New Global.Mono.Data.Sqlite.SqliteCommand(CommandText, Connection.Sqlite)
         End Function
 
         Public Function ExecuteScalar() As Object

@@ -11,12 +11,17 @@ Public Class ExportTests
         If form IsNot Nothing Then form.Dispose()
     End Sub
 
-    ' Starts the program on a period made of the given totals rows and exports it.
-    Private Function Export(ByVal ParamArray totals() As String) As List(Of String)
-        MakePeriod(period, "2026-12-14", totals)
+    ' Starts the program and chooses the test's period, exporting to <root>Out.
+    Private Sub ChooseThePeriod()
         form = StartForm()
         form.cboxPayPeriods.Text = Path.GetFileName(period)
         form.TxtFileLocation.Text = root & "Out"
+    End Sub
+
+    ' Starts the program on a period made of the given totals rows and exports it.
+    Private Function Export(ByVal ParamArray totals() As String) As List(Of String)
+        MakePeriod(period, "2026-12-14", totals)
+        ChooseThePeriod()
         Return Answer(Sub() form.BtnExport.PerformClick())
     End Function
 
@@ -49,9 +54,7 @@ Public Class ExportTests
     <Fact>
     Public Sub Export_WritesTheEarningCodesTypedInTheBoxes()
         MakePeriod(period, "2026-12-14", "0, 60, 60, 60, 60, 60, 60, 0, 60, 60, '1', 'Lee, David'")
-        form = StartForm()
-        form.cboxPayPeriods.Text = Path.GetFileName(period)
-        form.TxtFileLocation.Text = root & "Out"
+        ChooseThePeriod()
         form.TxtHoliday.Text = "HOLI"
         form.TxtVac.Text = "VACA"
         form.TxtSick.Text = "SICK"
@@ -70,9 +73,7 @@ Public Class ExportTests
     <Fact>
     Public Sub Export_StopsWithAMessage_OnAnEmptyFileNameOrALocationThatCannotBeMade()
         MakePeriod(period, "2026-12-14", "60, 0, 0, 0, 0, 0, 0, 0, 0, 0, '1', 'Lee, David'")
-        form = StartForm()
-        form.cboxPayPeriods.Text = Path.GetFileName(period)
-        form.TxtFileLocation.Text = root & "Out"
+        ChooseThePeriod()
         form.txtFileName.Text = " "
         Assert.Equal({"You must enter a name for the file to continue."}, Answer(Sub() form.BtnExport.PerformClick()))
         Assert.Empty(Directory.GetFiles(root & "Out"))
@@ -97,9 +98,7 @@ Public Class ExportTests
     <Fact>
     Public Sub Export_OfAPeriodWhoseDatabaseCannotBeRead_ExportsNothingAndSaysNothing()
         Directory.CreateDirectory(period)
-        form = StartForm()
-        form.cboxPayPeriods.Text = Path.GetFileName(period)
-        form.TxtFileLocation.Text = root & "Out"
+        ChooseThePeriod()
 
         Assert.Empty(Answer(Sub() form.BtnExport.PerformClick()))
         Assert.False(Directory.Exists(root & "Out"))

@@ -68,6 +68,13 @@ Friend Module TestSupport
         Return form
     End Function
 
+    ''' <summary>The text of a message box (Mono's MessageBoxForm), or Nothing for other forms.</summary>
+    Private Function MessageText(ByVal dialog As Form) As String
+        Dim text As Reflection.FieldInfo = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If text Is Nothing Then Return Nothing
+        Return CStr(text.GetValue(dialog))
+    End Function
+
     ''' <summary>
     ''' Runs action and closes every dialog it opens (message boxes, the folder dialog), returning
     ''' the message texts in order. onDialog, when given, sees each dialog before it is closed.
@@ -79,8 +86,7 @@ Friend Module TestSupport
             AddHandler timer.Tick,
                 Sub()
                     For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
-                        Dim text As Reflection.FieldInfo = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                        If text IsNot Nothing Then texts.Add(CStr(text.GetValue(dialog)))
+                        If MessageText(dialog) IsNot Nothing Then texts.Add(MessageText(dialog))
                         If onDialog IsNot Nothing Then onDialog()
                         dialog.Close()
                     Next
@@ -101,9 +107,8 @@ Friend Module TestSupport
         AddHandler timer.Tick,
             Sub()
                 For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    Dim text As Reflection.FieldInfo = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                    If text IsNot Nothing Then
-                        Console.WriteLine(text.GetValue(dialog))
+                    If MessageText(dialog) IsNot Nothing Then
+                        Console.WriteLine(MessageText(dialog))
                         Console.Out.Flush()
                         dialog.Close()
                     End If
