@@ -207,10 +207,10 @@ Module tpASCIIFileMod
                 sr.Close()
             Catch
                 MsgBox("Error Reading: " & FileName, MsgBoxStyle.Critical)
-                Result = ""
+                tpReadFile = ""
             End Try
         Catch
-            Result = ""
+            tpReadFile = ""
         End Try
     End Function
     Public Function tpWriteFile(ByVal FileName As String, ByVal fc() As String)
@@ -240,6 +240,8 @@ Module tpASCIIFileMod
             If BR.PeekChar <> -1 Then
                 Ch = BR.ReadByte()
                 COU += 1
+            Else
+                Exit Do
             End If
         Loop
         Try
@@ -339,7 +341,7 @@ Module tpASCIIFileMod
         Dim Contents As String
         Dim Fields() As String
         Dim IRec As String
-        Contents = tpReadFile(tpDataPath.Root & "\Trans\Trans.trn")
+        Contents = tpReadFile(FileName)
         Fields = Split(Contents, vbCrLf)
         ' RN = -1 asks for the last record. UpperBound - 1 skips the empty tail after the final
         ' CRLF, and RN returns the index that was used. An empty file leaves RN at -1 and returns
@@ -417,17 +419,18 @@ Module tpASCIIFileMod
         Dim Fields() As String
         Contents = tpReadFile(FileName)
         Fields = Split(Contents, vbCrLf)
-        ' RN = -1 appends. The new record fills the empty tail element, and writing every element
-        ' keeps the file ending in CRLF.
+        ' RN = -1 appends. The new record fills the empty tail element, and a new empty tail is
+        ' added after it; that tail is not written, so the file keeps ending in CRLF.
         If RN = -1 Then
             RN = Fields.GetUpperBound(0)
+            ReDim Preserve Fields(RN + 1)
         End If
         ' The fields are joined without padding, so each one must already have the width
         ' tpFillTransRec expects.
         Fields(RN) = Trans.ID & Trans.Status & Trans.Name & Trans.DateStr & Trans.Time & Trans.Type & Trans.OnTime & Trans.Dept & Trans.Shift & Trans.Company & Trans.Snap_To
         Dim SW As IO.StreamWriter
         SW = New IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
-        For loopIndex As Object = 0 To Fields.GetUpperBound(0)
+        For loopIndex As Object = 0 To Fields.GetUpperBound(0) - 1
             SW.WriteLine(Fields(loopIndex))
         Next
         SW.Close()
