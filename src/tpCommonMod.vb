@@ -822,9 +822,9 @@ Module tpCommonMod
             TIn = DayDateStr & " " & ShiftOUT(Shft * 7 + WeekDay)
             TInDS = DayDateStr
             ' When shift out is earlier on the clock than lunch out, lunch out is placed on the
-            ' following date.
+            ' preceding date.
             If DateDiff("n", ShiftLunchOUT(Shft * 7 + WeekDay), ShiftOUT(Shft * 7 + WeekDay)) < 0 Then
-                TInDS = DateAdd("d", 1, TInDS)
+                TInDS = DateAdd("d", -1, TInDS)
             End If
             TLuIn = TInDS & " " & ShiftLunchOUT(Shft * 7 + WeekDay)
 
@@ -916,6 +916,7 @@ Module tpCommonMod
             tpDataPath.Drive = ""
             tpDataPath.Root = ""
             tpDataPath.UNC = ""
+            regKey.Close()
             Return True
         End If
         regKey.Close()
@@ -927,7 +928,7 @@ Module tpCommonMod
         tpDataPath.Drive = Path.GetPathRoot(tpDataPath.Root).Replace("\", "")
         Dim res As Integer = WNetGetConnection(tpDataPath.Drive, UNCstring, lenStr)    'get UNC path
         UNCstring = Trim(UNCstring)
-        UNCstring = TPTrimNull(UNCstring)
+        UNCstring = TrimNull(UNCstring)
         tpDataPath.UNC = UNCstring
         ' Root is joined to the file name with no separator, so it must end with a backslash:
         ' "Z:\Data\" gives "Z:\Data\tpData.mdb".
@@ -965,6 +966,7 @@ Module tpCommonMod
         Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(regkeyPath, True)
         If Not (regKey Is Nothing) Then
             regKey.SetValue("Data Path", newDataPath)
+            tpSetDataPath = True
         Else
             MessageBox.Show("Error retrieving the data path.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             tpSetDataPath = False
@@ -980,7 +982,7 @@ Module tpCommonMod
         myAssembly = Reflection.Assembly.GetExecutingAssembly()
         Dim myAssmeblyName As Reflection.AssemblyName = myAssembly.GetName
 
-        Return (myAssmeblyName.Version.Major & "." & myAssmeblyName.Version.Minor & myAssmeblyName.Version.Revision)
+        Return (myAssmeblyName.Version.Major & "." & myAssmeblyName.Version.Minor & "." & myAssmeblyName.Version.Revision)
 
     End Function
 
