@@ -198,7 +198,6 @@ Module tpASCIIFileMod
     End Function
     Public Function tpReadFile(ByVal FileName As String) As String
         'Read a file into a string.
-        Dim Result As Object
         Try
             Dim sr As IO.StreamReader
             sr = New IO.StreamReader(FileName, System.Text.Encoding.UTF7)
